@@ -9,6 +9,19 @@ Public Class Form1
         Registered = True
     End Sub
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The licence file that RegForm.checkKey writes: user, e-mail, the two key parts and the
+        ' computer name's character sum.
+        Dim strKey As String = My.Application.Info.DirectoryPath + "\teltevex.key"
+        If Not IO.File.Exists(strKey) Then Return
+        Dim lines() As String = IO.File.ReadAllLines(strKey)
+        If lines.Length = 5 AndAlso lines(1).StartsWith("Email:") AndAlso _
+           RegForm.keyMatches(lines(1).Substring(6), lines(2), lines(3)) AndAlso _
+           lines(4) = RegForm.nameHash().ToString Then
+            makeReg()
+        End If
+    End Sub
+
     Private Sub btRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btRegister.Click
         Using reg As New RegForm
             reg.ShowDialog(Me)

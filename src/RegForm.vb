@@ -6,17 +6,19 @@ Imports System.IO
 Public Class RegForm
     Dim webAddress As String = "http://www.deskhelper.example"
 
-    Private Sub checkKey()
-        Dim asciiHash, wholeNum, finalNum As Integer
+    ' The key of an e-mail is its character sum times pi: the whole part and the first eight
+    ' decimals. checkKey and Form1's reading of the licence file both ask this.
+    Friend Shared Function keyMatches(ByVal email As String, ByVal key1 As String, ByVal key2 As String) As Boolean
+        Dim wholeNum, finalNum As Integer
         '--check email
         Dim decNum As Double = 0
         Dim a As Integer
         Dim inNum1, inNum2 As Integer
 
-        For a = 0 To txtEmail.TextLength - 1
+        For a = 0 To email.Length - 1
             ' Only the sum of character codes counts, so e-mails with the same letters in another
             ' order share a key.
-            decNum = decNum + Asc(Convert.ToChar(New String(txtEmail.Text.ToCharArray, a, 1)))
+            decNum = decNum + Asc(Convert.ToChar(New String(email.ToCharArray, a, 1)))
         Next
 
 
@@ -28,26 +30,35 @@ Public Class RegForm
         finalNum = Math.Round(decNum Mod 1, 8) * CInt(100000000)
 
         'convert key to integer(s);
-        Int32.TryParse(txtKey1.Text, inNum1)
+        Int32.TryParse(key1, inNum1)
         ' A non-numeric entry leaves the value at 0.
-        Int32.TryParse(txtKey2.Text, inNum2)
+        Int32.TryParse(key2, inNum2)
 
         'compare
-        If inNum1.Equals(wholeNum) And inNum2.Equals(finalNum) Then
+        Return inNum1.Equals(wholeNum) And inNum2.Equals(finalNum)
+    End Function
+
+    ' The computer name's character sum, the last line of the licence file.
+    Friend Shared Function nameHash() As Integer
+        Dim asciiHash, a As Integer
+        Dim valuestring As String = System.Windows.Forms.SystemInformation.ComputerName()
+        '--- do the hash
+        For a = 0 To valuestring.Length - 1
+            ' The computer name's character sum is written last, tying the file to this
+            ' machine name.
+            asciiHash = asciiHash + Asc(Convert.ToChar(New String(valuestring.ToCharArray, a, 1)))
+        Next
+        Return asciiHash
+    End Function
+
+    Private Sub checkKey()
+        If keyMatches(txtEmail.Text, txtKey1.Text, txtKey2.Text) Then
             '-----good key. create verification file
             Dim strKey As String = My.Application.Info.DirectoryPath + "\teltevex.key"
-            Dim valuestring As String = System.Windows.Forms.SystemInformation.ComputerName()
 
             ' AppendText adds to an existing file, so the old file is removed first to keep
             ' exactly five lines.
             If File.Exists(strKey) Then File.Delete(strKey)
-
-            '--- do the hash
-            For a = 0 To valuestring.Length - 1
-                ' The computer name's character sum is written last, tying the file to this
-                ' machine name.
-                asciiHash = asciiHash + Asc(Convert.ToChar(New String(valuestring.ToCharArray, a, 1)))
-            Next
 
             '---- create the actual license file---------
             Dim valueWrite As StreamWriter = File.AppendText(strKey)
@@ -55,14 +66,16 @@ Public Class RegForm
             valueWrite.WriteLine("Email:" & txtEmail.Text)
             valueWrite.WriteLine(txtKey1.Text)
             valueWrite.WriteLine(txtKey2.Text)
-            valueWrite.WriteLine(asciiHash.ToString)
+            valueWrite.WriteLine(nameHash().ToString)
 
             valueWrite.Flush()
             valueWrite.Close()
 
-            ' File.Encrypt relies on EFS and throws where it is unsupported, after the file has
-            ' already been written.
-            File.Encrypt(strKey)
+            ' File.Encrypt relies on EFS; where it is unsupported the file stays unencrypted.
+            Try
+                File.Encrypt(strKey)
+            Catch ex As PlatformNotSupportedException
+            End Try
             File.SetAttributes(strKey, FileAttributes.ReadOnly)
             File.SetAttributes(strKey, FileAttributes.Hidden)
 
