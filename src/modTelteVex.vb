@@ -9,7 +9,7 @@ Module modTelteVex
        Alias "FindWindowA" (ByVal lpClassName As String, _
        ByVal lpWindowName As String) As Integer
 
-    Private Declare Function FindWindowEx Lib "user32" Alias "FindWindowExA" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
+    Private Declare Function FindWindowEx Lib "user32" Alias "FindWindowExA" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, <MarshalAs(UnmanagedType.LPStr)> ByVal lpsz1 As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpsz2 As String) As Integer
     Private Declare Function SetWindowPos Lib "user32" _
                (ByVal hwnd As Integer, _
                 ByVal hWndInsertAfter As Integer, _
