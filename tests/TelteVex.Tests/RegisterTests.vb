@@ -32,6 +32,15 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
+    Sub CloseLeavesTheDialog()
+        Using reg As New TelteVex.RegForm
+            reg.Show()
+            reg.btCancel.PerformClick()
+            Assert.False(reg.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Sub LicenceFileWhoseKeyDoesNotMatchItsEmailLeavesForm1Unregistered()
         IO.File.WriteAllLines(keyFile, {"User:A User", "Email:user@deskhelper.example", "123", "4567", TelteVex.RegForm.nameHash().ToString})
         Try
